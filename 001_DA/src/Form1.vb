@@ -112,7 +112,7 @@ Public Class Form1
 
         Dim i As Integer
 
-        For i = 0 To wTotalBoard
+        For i = 0 To wTotalBoard - 1
             PIO821_CloseBoard(i)
         Next
 
