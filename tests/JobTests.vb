@@ -85,9 +85,9 @@ Public Class JobTests
     <Fact> Public Sub PollingCardTypeFillsRanges()
         Dim f As Form = Shown(New polling.Form1)
         Dim ranges As ComboBox = f.Controls("cbxInputRange")
-        Assert.Equal("-0.65 ~ 0.625", ranges.Items(3))
+        Assert.Equal("-2.5 ~ 2.5", Trim(ranges.Items(1)))
         CType(f.Controls("cbxCardType"), ComboBox).SelectedIndex = 1
-        Assert.Equal("-0.005 ~ 0.005", ranges.Items(3))
+        Assert.Equal("-0.5 ~ 0.5", Trim(ranges.Items(1)))
     End Sub
 
     ' 8. The input range sets the full scale shown in the boxes and the config code sent on Active.
