@@ -90,7 +90,8 @@ Public Class JobTests
         Assert.Equal("-0.5 ~ 0.5", Trim(ranges.Items(1)))
     End Sub
 
-    ' 8. The input range sets the full scale shown in the boxes and the config code sent on Active.
+    ' 8. The input range sets the full scale shown in the boxes and the config code sent on Active; a new card type
+    ' starts again from its first range.
     <Fact> Public Sub PollingRangeSetsScaleAndCode()
         Dim f As Form = Shown(New polling.Form1)
         CType(f.Controls("cbxCardType"), ComboBox).SelectedIndex = 1
@@ -98,6 +99,7 @@ Public Class JobTests
         Assert.Equal("0.05", f.Controls("tbxup").Text)
         Assert.Equal("-0.05", f.Controls("tbxdown").Text)
         CType(f.Controls("cbxCardType"), ComboBox).SelectedIndex = 0
+        Assert.Equal("5", f.Controls("tbxup").Text)
         CType(f.Controls("cbxInputRange"), ComboBox).SelectedIndex = 3
         Assert.Equal("0.625", f.Controls("tbxup").Text)
         CType(f.Controls("btnActive"), Button).PerformClick()

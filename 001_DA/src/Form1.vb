@@ -9,6 +9,7 @@ Public Class Form1
         If (wTotalBoard = 0) Then
             MsgBox("No PIO821 card in this system !!!")
             Me.Close()
+            Exit Sub
         End If
 
         lTotalBoard.Text = wTotalBoard

@@ -76,6 +76,7 @@ Public Class Form1
             cbxInputRange.Items.Add(" -0.05 ~ 0.05 ")
             cbxInputRange.Items.Add("-0.005 ~ 0.005")
         End If
+        cbxInputRange.SelectedIndex = 0
     End Sub
     '關閉
     Private Sub btnExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExit.Click
@@ -111,6 +112,7 @@ Public Class Form1
         If PIO821.PIO821_ADsPolling(nudSelect.Value, fBuffer(0), datano) Then   '連續讀取200筆
             MsgBox("AD Polling Error!")
             Me.Close()
+            Exit Sub
         End If
 
         Label12.Text = datano
@@ -126,6 +128,7 @@ Public Class Form1
             pbGB.DrawLine(P1, point1, point2)
             point1 = point2
         Next
+        pbGB.Dispose()
         timer1busy = False
     End Sub
 End Class
