@@ -24,7 +24,7 @@ Public Class Form1
 
     Private Sub undSelectBoard_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles undSelectBoard.ValueChanged
 
-        Dim Vout As Single
+        Dim vout As Single
 
         ' The selected board is made active again before every output write.
         PIO821_ActiveBoard(undSelectBoard.Value)
@@ -54,7 +54,7 @@ Public Class Form1
 
     Private Sub vsbV_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vsbV.ValueChanged
 
-        Dim Vout As Single
+        Dim vout As Single
 
         PIO821_ActiveBoard(undSelectBoard.Value)
 
@@ -81,7 +81,7 @@ Public Class Form1
 
     Private Sub rbt5v_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbt5v.Click
 
-        Dim Vout As Single
+        Dim vout As Single
 
         PIO821_ActiveBoard(undSelectBoard.Value)
 
@@ -96,7 +96,7 @@ Public Class Form1
 
     Private Sub rbt10v_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbt10v.Click
 
-        Dim Vout As Single
+        Dim vout As Single
 
         PIO821_ActiveBoard(undSelectBoard.Value)
 
