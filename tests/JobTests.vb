@@ -33,7 +33,7 @@ Public Class JobTests
         Dim f As New DA.Form1
         f.Show()
         Assert.Equal("2", f.Controls("lTotalBoard").Text)
-        Assert.Equal(1D, CType(f.Controls("undSelectBoard"), NumericUpDown).Maximum)
+        Assert.Equal(1D, CType(f.Controls("nudSelectBoard"), NumericUpDown).Maximum)
         Assert.Contains("PIO821_ActiveBoard(0)", card.ToString())
     End Sub
 
@@ -57,7 +57,7 @@ Public Class JobTests
     ' 4. Another board is activated and gets the current output.
     <Fact> Public Sub DASelectBoardWritesToIt()
         Dim f As Form = Shown(New DA.Form1)
-        CType(f.Controls("undSelectBoard"), NumericUpDown).Value = 1
+        CType(f.Controls("nudSelectBoard"), NumericUpDown).Value = 1
         Assert.Equal("PIO821_ActiveBoard(1)" & Environment.NewLine & "PIO821_DA(1, 1, 0)" & Environment.NewLine, card.ToString())
     End Sub
 

@@ -22,14 +22,14 @@ Partial Class Form1
         Me.ltTotalBoard = New System.Windows.Forms.Label
         Me.lTotalBoard = New System.Windows.Forms.Label
         Me.ltSelectBoard = New System.Windows.Forms.Label
-        Me.undSelectBoard = New System.Windows.Forms.NumericUpDown
+        Me.nudSelectBoard = New System.Windows.Forms.NumericUpDown
         Me.ltDAMODE = New System.Windows.Forms.Label
         Me.rbt5v = New System.Windows.Forms.RadioButton
         Me.rbt10v = New System.Windows.Forms.RadioButton
         Me.lShowv = New System.Windows.Forms.Label
         Me.vsbV = New System.Windows.Forms.VScrollBar
         Me.btnExit = New System.Windows.Forms.Button
-        CType(Me.undSelectBoard, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.nudSelectBoard, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
         'ltTotalBoard
@@ -59,12 +59,12 @@ Partial Class Form1
         Me.ltSelectBoard.TabIndex = 2
         Me.ltSelectBoard.Text = "SelectBoard:"
         '
-        'undSelectBoard
+        'nudSelectBoard
         '
-        Me.undSelectBoard.Location = New System.Drawing.Point(81, 25)
-        Me.undSelectBoard.Name = "undSelectBoard"
-        Me.undSelectBoard.Size = New System.Drawing.Size(41, 22)
-        Me.undSelectBoard.TabIndex = 3
+        Me.nudSelectBoard.Location = New System.Drawing.Point(81, 25)
+        Me.nudSelectBoard.Name = "nudSelectBoard"
+        Me.nudSelectBoard.Size = New System.Drawing.Size(41, 22)
+        Me.nudSelectBoard.TabIndex = 3
         '
         'ltDAMODE
         '
@@ -136,13 +136,13 @@ Partial Class Form1
         Me.Controls.Add(Me.rbt10v)
         Me.Controls.Add(Me.rbt5v)
         Me.Controls.Add(Me.ltDAMODE)
-        Me.Controls.Add(Me.undSelectBoard)
+        Me.Controls.Add(Me.nudSelectBoard)
         Me.Controls.Add(Me.ltSelectBoard)
         Me.Controls.Add(Me.lTotalBoard)
         Me.Controls.Add(Me.ltTotalBoard)
         Me.Name = "Form1"
         Me.Text = "DA DEMO"
-        CType(Me.undSelectBoard, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.nudSelectBoard, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -150,7 +150,7 @@ Partial Class Form1
     Friend WithEvents ltTotalBoard As System.Windows.Forms.Label
     Friend WithEvents lTotalBoard As System.Windows.Forms.Label
     Friend WithEvents ltSelectBoard As System.Windows.Forms.Label
-    Friend WithEvents undSelectBoard As System.Windows.Forms.NumericUpDown
+    Friend WithEvents nudSelectBoard As System.Windows.Forms.NumericUpDown
     Friend WithEvents ltDAMODE As System.Windows.Forms.Label
     Friend WithEvents rbt5v As System.Windows.Forms.RadioButton
     Friend WithEvents rbt10v As System.Windows.Forms.RadioButton

@@ -15,19 +15,19 @@ Public Class Form1
         lTotalBoard.Text = wTotalBoard
 
         ' Boards are numbered from zero, so the selector runs from 0 to wTotalBoard - 1.
-        undSelectBoard.Maximum = wTotalBoard - 1
+        nudSelectBoard.Maximum = wTotalBoard - 1
 
         ' Board 0 matches the selector's starting value.
         PIO821_ActiveBoard(0)
 
     End Sub
 
-    Private Sub undSelectBoard_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles undSelectBoard.ValueChanged
+    Private Sub nudSelectBoard_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudSelectBoard.ValueChanged
 
         Dim vout As Single
 
         ' The selected board is made active again before every output write.
-        PIO821_ActiveBoard(undSelectBoard.Value)
+        PIO821_ActiveBoard(nudSelectBoard.Value)
 
         If rbt5v.Checked = True Then
 
@@ -38,7 +38,7 @@ Public Class Form1
 
             lShowv.Text = Str(vout) & "V"
             ' Code 1 always goes with 5 V and 2 with 10 V. Keep this pairing in all four handlers.
-            PIO821_DA(undSelectBoard.Value, 1, vout)
+            PIO821_DA(nudSelectBoard.Value, 1, vout)
 
         Else
 
@@ -46,7 +46,7 @@ Public Class Form1
             vout = vsbV.Value / 4095 * 10
 
             lShowv.Text = Str(vout) & "V"
-            PIO821_DA(undSelectBoard.Value, 2, vout)
+            PIO821_DA(nudSelectBoard.Value, 2, vout)
 
         End If
 
@@ -56,7 +56,7 @@ Public Class Form1
 
         Dim vout As Single
 
-        PIO821_ActiveBoard(undSelectBoard.Value)
+        PIO821_ActiveBoard(nudSelectBoard.Value)
 
         If rbt5v.Checked = True Then
 
@@ -64,7 +64,7 @@ Public Class Form1
             vout = vsbV.Value / 4095 * 5
 
             lShowv.Text = Str(vout) & "V"
-            PIO821_DA(undSelectBoard.Value, 1, vout)
+            PIO821_DA(nudSelectBoard.Value, 1, vout)
 
         Else
 
@@ -73,7 +73,7 @@ Public Class Form1
             vout = vsbV.Value / 4095 * 10
 
             lShowv.Text = Str(vout) & "V"
-            PIO821_DA(undSelectBoard.Value, 2, vout)
+            PIO821_DA(nudSelectBoard.Value, 2, vout)
 
         End If
 
@@ -83,14 +83,14 @@ Public Class Form1
 
         Dim vout As Single
 
-        PIO821_ActiveBoard(undSelectBoard.Value)
+        PIO821_ActiveBoard(nudSelectBoard.Value)
 
         rbt10v.Checked = False
 
         vout = vsbV.Value / 4095 * 5
 
         lShowv.Text = Str(vout) & "V"
-        PIO821_DA(undSelectBoard.Value, 1, vout)
+        PIO821_DA(nudSelectBoard.Value, 1, vout)
 
     End Sub
 
@@ -98,14 +98,14 @@ Public Class Form1
 
         Dim vout As Single
 
-        PIO821_ActiveBoard(undSelectBoard.Value)
+        PIO821_ActiveBoard(nudSelectBoard.Value)
 
         rbt5v.Checked = False
 
         vout = vsbV.Value / 4095 * 10
 
         lShowv.Text = Str(vout) & "V"
-        PIO821_DA(undSelectBoard.Value, 2, vout)
+        PIO821_DA(nudSelectBoard.Value, 2, vout)
 
     End Sub
 
