@@ -120,10 +120,9 @@ Public Class Form1
         point1.X = 132.0
         ' A reading of +dVrange plots at y=130, zero at 190, and -dVrange at 250.
         point1.Y = 190 - 60 * (fBuffer(0) / dVrange)
-        ' The upper bound must stay equal to datano - 1.
-        For a As Integer = 1 To 199
+        For a As Integer = 1 To datano - 1
             ' X steps 2 px per sample, so a=1 gives 134 and a=199 gives 530.
-            point2.X = 130.0 + (400 * (a + 1)) / 200
+            point2.X = 130.0 + (400 * (a + 1)) / datano
             point2.Y = 190 - 60 * (fBuffer(a) / dVrange)
             pbGB.DrawLine(P1, point1, point2)
             point1 = point2
